@@ -311,8 +311,8 @@ Public Class Form1
         If Abs(CN) > 1 Then
             '"Сдвигаем" показатель степени 10 на количество
             'знаков до запятой, меняя соответственно множитель
-            CD += Len(Round(CN, 0).ToString) - 1
-            CN /= 10 ^ (Len(Round(CN, 0).ToString) - 1)
+            CD += Len(Round(Abs(CN), 0).ToString) - 1
+            CN /= 10 ^ (Len(Round(Abs(CN), 0).ToString) - 1)
         End If
 
         If Abs(CN) < 1 Then
@@ -321,8 +321,8 @@ Public Class Form1
             'показатель степени уменьшаем об.
             'количество
             Dim [Short] As String
-            [Short] = CN.ToString
-            For I = 1 To Len(CN.ToString)
+            [Short] = Abs(CN).ToString
+            For I = 1 To Len([Short])
                 Select Case Mid([Short], I, 1)
                     Case "0"
                         Continue For
