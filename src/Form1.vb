@@ -301,6 +301,8 @@ Public Class Form1
     Private Sub Cancel()
         'Очищает экран и все записанные данные
         NumText.Text = "0"
+        ' IsB_Click still shows CN after a sum that ToSum refused or cancelled.
+        CN = 0
         MinusZ = False
         Oper = 0
     End Sub
