@@ -1,24 +1,5 @@
 Public Class ArithmeticTests
 
-    ''' <summary>Types each part of a sum on the keys: a number, an operator key name, or "=".</summary>
-    Private Function Calculate(ByVal ParamArray parts() As String) As String
-        Using calculator = Open()
-            For Each part In parts
-                If part = "=" Then
-                    Press(calculator, "IsB")
-                ElseIf part.EndsWith("B") Then
-                    Press(calculator, part)
-                Else
-                    Dim mantissa = part.Split("E"c)
-                    Type(calculator, mantissa(0).TrimStart("-"c))
-                    If part.StartsWith("-") Then Press(calculator, "ZnakB")
-                    If mantissa.Length > 1 Then Answering(Sub() Press(calculator, "Step10B"), mantissa(1))
-                End If
-            Next
-            Return Screen(calculator)
-        End Using
-    End Function
-
     <Fact>
     Public Sub FourOperationsAddAndSubtractExponentsAsTheyShould()
         Assert.Equal("8", Calculate("5", "PlusB", "3", "="))
@@ -41,33 +22,31 @@ Public Class ArithmeticTests
     End Sub
 
     <Fact>
-    Public Sub AddingOtherExponentsAsksToBringThemToOne()
+    Public Sub AddingOtherExponentsAsksToBringThemToOneAndNoClears()
         Using calculator = Open()
-            Type(calculator, "1,5")
-            Answering(Sub() Press(calculator, "Step10B"), "3")
-            Press(calculator, "PlusB", "Num2B")
+            Enter(calculator, "1,5E3", "PlusB", "2")
             Dim said = Answering(Sub() Press(calculator, "IsB"), "Yes")
             Assert.StartsWith("Складываемые числа различны по показателю степени 10.", said.Single())
             Assert.Equal("1,502E3", Screen(calculator))
 
-            Answering(Sub() Press(calculator, "Step10B"), "-3")
-            Press(calculator, "PlusB", "Num2B")
+            Enter(calculator, "PlusB", "2")
             Answering(Sub() Press(calculator, "IsB"), "No")
             Assert.Equal("0", Screen(calculator))
         End Using
     End Sub
 
     <Fact>
-    Public Sub AdditionRefusesExponentsTenApartAndDivisionRefusesZero()
+    Public Sub ResultsRefuseExponentsTenApartDivisionByZeroAndPowersBeyond1000()
         Using calculator = Open()
-            Type(calculator, "1")
-            Answering(Sub() Press(calculator, "Step10B"), "10")
-            Press(calculator, "PlusB", "Num1B")
+            Enter(calculator, "1E600", "UmnojB", "1E600")
+            Assert.Equal({"Предельное значение степени 1000! Обнуление"}, Answering(Sub() Press(calculator, "IsB"), "OK"))
+            Assert.Equal("0", Screen(calculator))
+
+            Enter(calculator, "1E10", "PlusB", "1")
             Assert.EndsWith("приведите эти числа к общему показателю!", Answering(Sub() Press(calculator, "IsB"), "OK").Single())
             Assert.Equal("0", Screen(calculator))
 
-            Type(calculator, "6")
-            Press(calculator, "DelitB")
+            Enter(calculator, "6", "DelitB")
             Assert.Equal({"Деление на ноль невозможно!"}, Answering(Sub() Press(calculator, "IsB"), "OK"))
             Assert.Equal("0", Screen(calculator))
         End Using

@@ -12,13 +12,7 @@ Public Class EntryTests
 
     <Fact>
     Public Sub CommaComesOnceAndNeverAfterAnExponent()
-        Using calculator = Open()
-            Type(calculator, "1,,5")
-            Assert.Equal("1,5", Screen(calculator))
-            Answering(Sub() Press(calculator, "Step10B"), "3")
-            Press(calculator, "CommaB")
-            Assert.Equal("1,5E3", Screen(calculator))
-        End Using
+        Assert.Equal("1,5E3", Calculate("1,,5E3", "CommaB"))
     End Sub
 
     <Fact>
@@ -37,10 +31,7 @@ Public Class EntryTests
     <Fact>
     Public Sub BackspaceTakesTheLastCharacterOrTheWholeExponentAndFallsBackToZero()
         Using calculator = Open()
-            Type(calculator, "12,5")
-            Answering(Sub() Press(calculator, "Step10B"), "-12")
-            Press(calculator, "DelB")
-            Assert.Equal("12,5", Screen(calculator))
+            Assert.Equal("12,5", Enter(calculator, "12,5E-12", "DelB"))
             Press(calculator, "DelB", "DelB")
             Assert.Equal("12", Screen(calculator))
             Press(calculator, "ZnakB", "DelB", "DelB")
@@ -50,11 +41,7 @@ Public Class EntryTests
 
     <Fact>
     Public Sub CancelClearsTheScreenAndThePendingOperation()
-        Using calculator = Open()
-            Type(calculator, "5")
-            Press(calculator, "PlusB", "Num3B", "CancelB", "Num4B", "IsB")
-            Assert.Equal("4", Screen(calculator))
-        End Using
+        Assert.Equal("4", Calculate("5", "PlusB", "3", "CancelB", "4", "="))
     End Sub
 
     <Fact>

@@ -41,6 +41,45 @@ Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Enters each part on the keys and returns the screen: a number (with its sign and exponent),
+    ''' "=" or the name of a key or menu item.
+    ''' </summary>
+    Function Enter(ByVal calculator As Form, ByVal ParamArray parts() As String) As String
+        For Each part In parts
+            If part = "=" Then
+                Press(calculator, "IsB")
+            ElseIf Char.IsDigit(part(0)) Or part(0) = "-"c Then
+                Dim mantissa = part.Split("E"c)
+                Type(calculator, mantissa(0).TrimStart("-"c))
+                If part.StartsWith("-") Then Press(calculator, "ZnakB")
+                If mantissa.Length > 1 Then Answering(Sub() Press(calculator, "Step10B"), mantissa(1))
+            Else
+                Press(calculator, part)
+            End If
+        Next
+        Return Screen(calculator)
+    End Function
+
+    ''' <summary>Enters the parts on a new calculator and returns its screen.</summary>
+    Function Calculate(ByVal ParamArray parts() As String) As String
+        Using calculator = Open()
+            Return Enter(calculator, parts)
+        End Using
+    End Function
+
+    ''' <summary>Enters the number, then presses the key and returns the message that it shows.</summary>
+    Function Refusal(ByVal number As String, ByVal key As String) As String
+        Using calculator = Open()
+            Enter(calculator, number)
+            Return Answering(Sub() Press(calculator, key), "OK").Single()
+        End Using
+    End Function
+
+    Sub Pick(ByVal calculator As Form, ByVal list As String, ByVal item As String)
+        CType(calculator.Controls.Find(list, True)(0), ComboBox).SelectedItem = item
+    End Sub
+
     Function Screen(ByVal calculator As Form) As String
         Return calculator.Controls.Find("NumText", True)(0).Text
     End Function
