@@ -914,7 +914,7 @@ Public Class Form1
         If InvB.Checked = True Then
             PrepareC()
             CD = 0
-            NumText.Text = Abs(1 / Atan(CN)).ToString
+            NumText.Text = Abs(PI / 2 - Atan(CN)).ToString
             InvB.Checked = False
             Return
         End If

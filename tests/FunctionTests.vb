@@ -33,7 +33,8 @@ Public Class FunctionTests
                 Assert.False(Checked(calculator, "InvB"))
             Next
             Assert.Equal({"0,5235987756", "1,0471975511966", "0,463647609000806"}, results)
-            Assert.Equal("0,463647609000806", Enter(calculator, "InvB", "SecB", "CosecB"))
+            Assert.Equal({"0,785398163397448", "1,5707963267949"}, {"1", "0"}.Select(Function(x) Enter(calculator, "CancelB", x, "InvB", "CtgB")))
+            Assert.Equal("1,5707963267949", Enter(calculator, "InvB", "SecB", "CosecB"))
             Assert.True(Checked(calculator, "InvB"))
             Enter(calculator, "CancelB", "2")
             Assert.Equal({"Синус не может быть меньше -1 и больше 1!"}, Answering(Sub() Press(calculator, "SinB"), "OK"))
