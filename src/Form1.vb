@@ -384,8 +384,8 @@ Public Class Form1
         End If
     End Sub
     Private Sub ChangeNum(ByVal W As Integer)
-        ' The zero test reads the screen text, not CN.
-        If NumText.Text = "0" Then
+        ' Only a zero on screen and in CN is refused: ToSum scales A while B is on screen.
+        If CN = 0 And NumText.Text = "0" Then
             MessageBox.Show( _
              "Умножение на ноль!", MBT2, MessageBoxButtons.OK, MBI2)
             Return
@@ -506,9 +506,10 @@ Public Class Form1
         Cancel()
     End Sub
     Private Sub ToPow(ByVal n As Integer)
-        ' The power is computed in Double and converted back to Decimal. A mantissa result beyond
-        ' Decimal's range, about 7,9 E28, raises OverflowException. The exponent scales by n, so 3
-        ' E4 squared is 9 E8.
+        ' The integer digits of the mantissa move to the exponent first, so a long mantissa's power
+        ' stays within Decimal's range. The exponent scales by n, so 3 E4 squared is 9 E8.
+        CD += Len(Round(Abs(CN), 0).ToString) - 1
+        CN /= 10 ^ (Len(Round(Abs(CN), 0).ToString) - 1)
         CN = CN ^ n
         If CN = 0 Then
             CD = 0
@@ -530,7 +531,7 @@ Public Class Form1
 
         'Приводим множитель и к виду степени,
         'соответствующему степени корня
-        If CD > 15 Then
+        If Abs(CD) > 15 Then
             I = 0
             Do While I <= 10
                 If Int(CD / m) = (CD / m) Then
@@ -573,6 +574,8 @@ Public Class Form1
     Private Sub UmnojB_Click( _
             ByVal sender As Object, ByVal e As System.EventArgs) Handles UmnojB.Click
         PrepareC()
+        ' A long mantissa is brought to standard form, so that A times or over B stays a Decimal.
+        Standart()
         AN = CN
         AD = CD
         Oper = 2
@@ -582,6 +585,8 @@ Public Class Form1
     Private Sub DelitB_Click(ByVal sender As System.Object _
     , ByVal e As System.EventArgs) Handles DelitB.Click
         PrepareC()
+        ' A long mantissa is brought to standard form, so that A times or over B stays a Decimal.
+        Standart()
         AN = CN
         AD = CD
         Oper = 1
@@ -786,7 +791,7 @@ Public Class Form1
             CD = 0
             ' The inverse accepts only -1 < x < 1; both end points are refused.
             If CN < 1 And CN > -1 Then
-                NumText.Text = Abs(Round(Asin(CN), 10)).ToString
+                NumText.Text = Round(Asin(CN), 10).ToString
                 InvB.Checked = False
                 Return
             Else
@@ -870,7 +875,7 @@ Public Class Form1
         If InvB.Checked = True Then
             PrepareC()
             CD = 0
-            NumText.Text = Abs(Atan(CN)).ToString
+            NumText.Text = Atan(CN).ToString
             InvB.Checked = False
             Return
         End If
@@ -1198,6 +1203,12 @@ Public Class Form1
         PrepareC()
         ' Only the absolute value of the mantissa is used; the sign and the exponent are ignored.
         CD = 0
+        If CN = 0 Then
+            MessageBox.Show( _
+            "Умножение на ноль в логарифмах невозможно!", _
+                MBT3, MessageBoxButtons.OK, MBI3)
+            Return
+        End If
         CN = Abs(CN)
         CN = Log(CN)
         ToSee()
@@ -1206,6 +1217,12 @@ Public Class Form1
     Private Sub M6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M6.Click
         PrepareC()
         CD = 0
+        If CN = 0 Then
+            MessageBox.Show( _
+            "Умножение на ноль в логарифмах невозможно!", _
+                MBT3, MessageBoxButtons.OK, MBI3)
+            Return
+        End If
         CN = Abs(CN)
         CN = Log10(CN)
         ToSee()
@@ -1215,8 +1232,14 @@ Public Class Form1
         PrepareC()
         CD = 0
         ' The argument is taken without sign and rounded to one decimal. Exp of up to 66,5 fits a
-        ' Decimal, but 66,6 goes past Decimal's maximum.
+        ' Decimal, but 66,6 goes past Decimal's maximum and is refused.
         CN = Round(Abs(CN), 1)
+        If CN > 66.5 Then
+            MessageBox.Show( _
+           "Очень большое число для нахождения его экспоненты!", _
+                MBT3, MessageBoxButtons.OK, MBI3)
+            Return
+        End If
         CN = Exp(CN)
         ToSee()
     End Sub

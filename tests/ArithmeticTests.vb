@@ -6,6 +6,8 @@ Public Class ArithmeticTests
         Assert.Equal("5", Calculate("9", "MinusB", "4", "="))
         Assert.Equal("8E5", Calculate("2E3", "UmnojB", "4E2", "="))
         Assert.Equal("3E3", Calculate("6E5", "DelitB", "2E2", "="))
+        Assert.Equal("4E30", Calculate("2000000000000000", "UmnojB", "2000000000000000", "="))
+        Assert.Equal("2E30", Calculate("2000000000000000", "DelitB", "0,000000000000001", "="))
     End Sub
 
     <Fact>
@@ -32,6 +34,10 @@ Public Class ArithmeticTests
             Enter(calculator, "PlusB", "2")
             Answering(Sub() Press(calculator, "IsB"), "No")
             Assert.Equal("0", Screen(calculator))
+
+            Enter(calculator, "1,5E3", "PlusB", "0")
+            Assert.Single(Answering(Sub() Press(calculator, "IsB"), "Yes"))
+            Assert.Equal("1,5E3", Screen(calculator))
         End Using
     End Sub
 

@@ -33,6 +33,7 @@ Public Class FunctionTests
                 Assert.False(Checked(calculator, "InvB"))
             Next
             Assert.Equal({"0,5235987756", "1,0471975511966", "0,463647609000806"}, results)
+            Assert.Equal({"-0,5235987756", "-0,463647609000806"}, {"SinB", "TgB"}.Select(Function(key) Enter(calculator, "CancelB", "-0,5", "InvB", key)))
             Assert.Equal({"0,785398163397448", "1,5707963267949"}, {"1", "0"}.Select(Function(x) Enter(calculator, "CancelB", x, "InvB", "CtgB")))
             Assert.Equal("1,5707963267949", Enter(calculator, "InvB", "SecB", "CosecB"))
             Assert.True(Checked(calculator, "InvB"))
@@ -79,6 +80,7 @@ Public Class FunctionTests
     <Fact>
     Public Sub PowersScaleTheExponent()
         Assert.Equal("9E8", Calculate("3E4", "SqpB"))
+        Assert.Equal("4E30", Calculate("2000000000000000", "SqpB"))
         Assert.Equal("8", Calculate("2", "CubeB"))
         For n = 2 To 10
             Assert.Equal(2 ^ n, Double.Parse(Calculate("2", "M1" & (n - 1))))
@@ -91,6 +93,11 @@ Public Class FunctionTests
         Assert.Equal("2E6", Calculate("8E18", "M22"))
         Assert.Equal("-3", Calculate("-27", "M22"))
         Assert.Equal("2", Calculate("-4", "SqrtB"))
+        Using calculator = Open()
+            Enter(calculator, "4E-17")
+            Assert.Empty(Answering(Sub() Press(calculator, "SqrtB")))
+            Assert.Equal("6,32455532033676E-9", Screen(calculator))
+        End Using
         For n = 2 To 10
             Assert.Equal(2, Double.Parse(Calculate(CStr(2 ^ n), "M2" & (n - 1))))
         Next
@@ -108,6 +115,9 @@ Public Class FunctionTests
         Assert.Equal("2,30258509299405", Calculate("10", "M5"))
         Assert.Equal("3", Calculate("1000", "M6"))
         Assert.Equal("7,38905609893065", Calculate("2", "M7"))
+        Assert.Equal("Умножение на ноль в логарифмах невозможно!", Refusal("0", "M5"))
+        Assert.Equal("Умножение на ноль в логарифмах невозможно!", Refusal("0", "M6"))
+        Assert.Equal("Очень большое число для нахождения его экспоненты!", Refusal("67", "M7"))
         Using calculator = Open()
             Enter(calculator, "10")
             Pick(calculator, "ComboBox1", "e")
