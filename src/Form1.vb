@@ -322,10 +322,10 @@ Public Class Form1
             'с до первой отличной от нуля цифры,
             'показатель степени уменьшаем об.
             'количество
-            Dim [Short] As String
-            [Short] = Abs(CN).ToString
-            For I = 1 To Len([Short])
-                Select Case Mid([Short], I, 1)
+            Dim Digits As String
+            Digits = Abs(CN).ToString
+            For I = 1 To Len(Digits)
+                Select Case Mid(Digits, I, 1)
                     Case "0"
                         Continue For
                     Case ","
@@ -519,11 +519,11 @@ Public Class Form1
     End Sub
     Private Sub ToRoot(ByVal m As Integer)
         ' m - степень корня
-        Dim MinusB As Boolean
+        Dim Negative As Boolean
         If CN < 0 Then
-            MinusB = True
+            Negative = True
         Else
-            MinusB = False
+            Negative = False
         End If
         ' The sign is removed before the fractional power, because a Double power 1/m of a
         ' negative base gives NaN. It is put back below only for odd m.
@@ -560,7 +560,7 @@ Public Class Form1
             ' m = 3 gives 2 E6.
             CD /= m
         End If
-        If MinusB = True Then
+        If Negative = True Then
             If Int(m / 2) <> m / 2 Then
                 CN = -CN
             End If
