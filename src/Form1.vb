@@ -17,7 +17,6 @@ Public Class Form1
     Dim Ans2 As String
     Dim I As Integer
     Dim I2 As Integer
-    Dim I3 As Integer
 
     Dim MBR As DialogResult
 
@@ -175,9 +174,7 @@ Public Class Form1
 
     Private Sub ZnakB_Click( _
             ByVal sender As Object, ByVal e As System.EventArgs) Handles ZnakB.Click
-        Dim N As String
-        N = Mid(NumText.Text, 1, 1)
-        If N = "-" Then
+        If Mid(NumText.Text, 1, 1) = "-" Then
             MinusZ = False
             NumText.Text = NumText.Text.Remove(0, 1)
             Return
@@ -202,9 +199,7 @@ Public Class Form1
         ' characters are removed from index 4, leaving "12,5".
         For I = 1 To NumText.Text.Length
             If Mid(NumText.Text, I, 1) = "E" Then
-                I2 = NumText.Text.Length - I + 1
-                I3 = I - 1
-                NumText.Text = NumText.Text.Remove(I3, I2)
+                NumText.Text = NumText.Text.Remove(I - 1, NumText.Text.Length - I + 1)
                 Return
             End If
         Next
@@ -1465,9 +1460,7 @@ Public Class Form1
         I = Convert.ToInt32(Decimal.Parse(CN.ToString))
         ' Convert.ToString(Int32, base) accepts only bases 2, 8, 10 and 16; the list offers 2, 8
         ' and 16. ToUpper capitalises hex letters, so 26 gives "1A".
-        Ans = Convert.ToString(I, I2)
-        Ans = Ans.ToUpper()
-        NumText.Text = Ans
+        NumText.Text = Convert.ToString(I, I2).ToUpper()
 
         If I = 0 Then
             Beep()
@@ -1504,9 +1497,7 @@ Public Class Form1
 
         I = Convert.ToInt32(CN)
         ' Unlike in the combo box, hex letters stay lower case here, so 26 gives "1a".
-        Ans = Convert.ToString(I, n)
-
-        NumText.Text = Ans
+        NumText.Text = Convert.ToString(I, n)
 
         If I = 0 Then
             Beep()
