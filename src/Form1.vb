@@ -1406,11 +1406,11 @@ Public Class Form1
 
     Private Sub M031_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M031.Click
         Do
-            I = MessageBox.Show( _
+            MBR = MessageBox.Show( _
            "Can not find file 'myhelp.dll' in application root directory", _
             "File isn't exist", MessageBoxButtons.RetryCancel, _
             MessageBoxIcon.Exclamation)
-        Loop While I = DialogResult.Retry
+        Loop While MBR = DialogResult.Retry
     End Sub
 
     Private Sub M032_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M032.Click
@@ -1457,7 +1457,7 @@ Public Class Form1
             Return
         End If
 
-        I = Convert.ToInt32(Decimal.Parse(CN.ToString))
+        I = Convert.ToInt32(CN)
         ' Convert.ToString(Int32, base) accepts only bases 2, 8, 10 and 16; the list offers 2, 8
         ' and 16. ToUpper capitalises hex letters, so 26 gives "1A".
         NumText.Text = Convert.ToString(I, I2).ToUpper()
